@@ -166,7 +166,7 @@ Partial Class Form1
             ' The third argument False makes the request synchronous. The UI thread waits here
             ' until the response arrives, and the header is read right after send. Only the
             ' response's Date header is used.
-            Http.Open("POST", "https://www.baidu.com", False)
+            Http.Open("POST", System.Configuration.ConfigurationManager.AppSettings("TimeUrl"), False)
             Http.send()
             ' The HTTP Date header has the form "Sun, 06 Nov 1994 08:49:37 GMT". Mid from position
             ' 5 for 21 characters drops the weekday and comma and keeps "06 Nov 1994 08:49:37 ".
