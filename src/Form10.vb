@@ -1,0 +1,2 @@
+Partial Class Form10
+End Class

@@ -1,0 +1,2 @@
+Partial Class Form11
+End Class

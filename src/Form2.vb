@@ -1,0 +1,2 @@
+Partial Class Form2
+End Class

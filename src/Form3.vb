@@ -1,0 +1,2 @@
+Partial Class Form3
+End Class

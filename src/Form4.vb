@@ -1,0 +1,2 @@
+Partial Class Form4
+End Class

@@ -1,0 +1,2 @@
+Partial Class Form5
+End Class

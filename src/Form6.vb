@@ -1,0 +1,2 @@
+Partial Class Form6
+End Class

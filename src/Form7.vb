@@ -1,0 +1,2 @@
+Partial Class Form7
+End Class

@@ -1,0 +1,2 @@
+Partial Class Form8
+End Class
