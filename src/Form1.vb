@@ -180,6 +180,165 @@ err1:
         ' is the default Date, which Command21 tests for.
         MsgBox("程序须联网使用，请检查网络连接情况是否正常。", MsgBoxStyle.OkOnly, "网络连接出错")
     End Sub
+    ''' <summary>
+    ''' Computes the fee chosen in Frame1 by the standard in that type's combo, in 万元 throughout.
+    ''' The fee goes to Text2 (元) and Text9 (万元), and every step to Text8.
+    ''' </summary>
+    Public Sub jsdlf()
+        Dim biaozhun As String, je As Double, fy As Double, xf As Double, yuan As Double, gc As String
+        Dim x() As Double, y() As Double, fl()() As Double
+        If Option1.Checked Then
+            biaozhun = Combo6.Text
+        ElseIf Option2.Checked Then
+            biaozhun = Combo7.Text
+        ElseIf Option3.Checked Then
+            biaozhun = Combo8.Text
+        ElseIf Option7.Checked Then
+            biaozhun = Combo9.Text
+        ElseIf Option8.Checked Then
+            biaozhun = Combo10.Text
+        Else
+            MsgBox("请先在第1步选择计算内容。", MsgBoxStyle.OkOnly, "输入出错")
+            Exit Sub
+        End If
+        If biaozhun = "" Then
+            MsgBox("请在第1步选择计算标准。", MsgBoxStyle.OkOnly, "输入出错")
+            Exit Sub
+        End If
+        If (Option7.Checked Or Option8.Checked) And Combo5.Text = "" Then
+            MsgBox("请在第2步选择具体内容。", MsgBoxStyle.OkOnly, "输入出错")
+            Exit Sub
+        End If
+        If Not IsNumeric(Text1.Text) Then
+            MsgBox("请在第3步输入金额（数字）。", MsgBoxStyle.OkOnly, "输入出错")
+            Exit Sub
+        End If
+        Dim xiaoyi As Boolean = Option8.Checked And Combo5.Text = "6.1竣工结算审核：基本+效益"
+        If xiaoyi And Not IsNumeric(Text3.Text) Then
+            MsgBox("请输入|核减额|+核增额（数字）。", MsgBoxStyle.OkOnly, "输入出错")
+            Exit Sub
+        End If
+        je = CDbl(Text1.Text)
+        If Combo1.Text = "元" Then je = je / 10000
+        gc = "计算过程：" & vbCrLf & "计算标准：" & biaozhun & "；计费额：" & geshi(je) & "万元" & vbCrLf
+        If Option1.Checked Then
+            ' Rates in % for 货物, 服务, 工程 (Option4, 5, 6); x holds the brackets' upper ends.
+            If biaozhun = "计价格[2002]1980号" Then
+                ' Above 100000 the program charges 0.01%, as Text7's note 3 says.
+                x = {100, 500, 1000, 5000, 10000, 100000}
+                fl = {New Double() {1.5, 1.1, 0.8, 0.5, 0.25, 0.05, 0.01}, New Double() {1.5, 0.8, 0.45, 0.25, 0.1, 0.05, 0.01}, New Double() {1.0, 0.7, 0.55, 0.35, 0.2, 0.05, 0.01}}
+            ElseIf biaozhun = "发改价格[2011]534号" Then
+                x = {100, 500, 1000, 5000, 10000, 50000, 100000, 500000, 1000000}
+                fl = {New Double() {1.5, 1.1, 0.8, 0.5, 0.25, 0.05, 0.035, 0.008, 0.006, 0.004}, New Double() {1.5, 0.8, 0.45, 0.25, 0.1, 0.05, 0.035, 0.008, 0.006, 0.004}, New Double() {1.0, 0.7, 0.55, 0.35, 0.2, 0.05, 0.035, 0.008, 0.006, 0.004}}
+            Else '桂建标[2018]37号
+                x = {100, 500, 1000, 5000, 10000, 50000, 100000, 500000, 1000000}
+                fl = {New Double() {0.945, 0.693, 0.504, 0.315, 0.1575, 0.0315, 0.02205, 0.00504, 0.00378, 0.00252}, New Double() {0.945, 0.504, 0.2835, 0.1575, 0.063, 0.0315, 0.02205, 0.00504, 0.00378, 0.00252}, New Double() {0.63, 0.441, 0.3465, 0.2205, 0.126, 0.0315, 0.02205, 0.00504, 0.00378, 0.00252}}
+            End If
+            Dim lb As Integer = IIf(Option4.Checked, 0, IIf(Option5.Checked, 1, 2))
+            fy = ljjs(je, x, fl(lb), 100, gc)
+            If biaozhun = "发改价格[2011]534号" Then
+                Dim xiane As Double = New Double() {350, 300, 450}(lb)
+                If fy > xiane Then
+                    fy = xiane
+                    gc = gc & "超过" & Choose(lb + 1, "货物", "服务", "工程") & "招标一次代理服务费最高限额，按" & xiane & "万元计" & vbCrLf
+                End If
+            End If
+        ElseIf Option2.Checked Or Option3.Checked Then
+            If Option2.Checked Then
+                x = {200, 500, 1000, 3000, 5000, 8000, 10000, 20000, 40000, 60000, 80000, 100000, 200000, 400000, 600000, 800000, 1000000, 2000000}
+                y = {9.0, 20.9, 38.8, 103.8, 163.9, 249.6, 304.8, 566.8, 1054.0, 1515.2, 1960.1, 2393.4, 4450.8, 8276.7, 11897.5, 15391.4, 18793.8, 34948.9}
+                If biaozhun = "桂建标[2018]37号" Then
+                    ' Its 基价 is 计价格[2002]10号's × 0.9, which gives the 1.45% of Form7's note above the table.
+                    For i As Integer = 0 To UBound(y)
+                        y(i) = y(i) * 0.9
+                    Next
+                    fy = czjs(je, x, y, 1.45, gc)
+                Else
+                    fy = czjs(je, x, y, 1.6, gc)
+                End If
+            Else
+                ' 桂建标[2018]37号 charges supervision by 发改价格[2007]670号's table as it stands.
+                x = {500, 1000, 3000, 5000, 8000, 10000, 20000, 40000, 60000, 80000, 100000, 200000, 400000, 600000, 800000, 1000000}
+                y = {16.5, 30.1, 78.1, 120.8, 181.0, 218.6, 393.4, 708.2, 991.4, 1255.8, 1507.0, 2712.5, 4882.6, 6835.6, 8658.4, 10390.1}
+                fy = czjs(je, x, y, 1.039, gc)
+            End If
+            gc = gc & "收费=" & geshi(fy) & "×" & Option4.Text & Val(Combo2.Text) & "×" & Option5.Text & Val(Combo3.Text) & "×" & Option6.Text & Val(Combo4.Text)
+            fy = fy * Val(Combo2.Text) * Val(Combo3.Text) * Val(Combo4.Text)
+            gc = gc & "=" & geshi(fy) & "万元" & vbCrLf
+        ElseIf Option7.Checked Then
+            ' Each item's fee at the brackets' ends, by 桂价经字[2000]88号 below 3000 and 计价格[1999]1283号 above.
+            x = {0, 500, 1000, 3000, 10000, 50000, 100000, 500000}
+            fl = {New Double() {1, 1.5, 2.5, 6, 14, 37, 55, 100}, New Double() {2, 4, 6, 12, 28, 75, 110, 200}, New Double() {0.5, 1, 1.5, 4, 8, 12, 15, 17}, New Double() {1, 1.5, 2.5, 5, 10, 15, 20, 25}}
+            fy = czjs(je, x, fl(Combo5.SelectedIndex), 0, gc)
+            gc = gc & "收费=" & geshi(fy) & "×" & Option4.Text & Val(Combo2.Text) & "×" & Option6.Text & Val(Combo4.Text)
+            fy = fy * Val(Combo2.Text) * Val(Combo4.Text)
+            gc = gc & "=" & geshi(fy) & "万元" & vbCrLf
+        Else
+            ' Rates in ‰ for the items of Combo5, in its order.
+            fl = {New Double() {0.7, 0.5, 0.3, 0.2, 0.12}, New Double() {1.7, 1.4, 1.2, 1.0, 0.8}, New Double() {3.5, 2.5, 2.0, 1.6, 1.3}, New Double() {3.9, 3.0, 2.6, 2.2, 1.8}, New Double() {5.2, 4.0, 3.4, 2.8, 2.4}, New Double() {3.0, 2.0, 1.5, 1.2, 1.0}, New Double() {5.4, 4.2, 3.5, 2.9, 2.5}, New Double() {15, 12, 10, 8.5, 7}, New Double() {13, 10, 8.5, 7.5, 6}, New Double() {9, 7, 6, 5, 4}}
+            fy = ljjs(je, New Double() {1000, 5000, 20000, 50000}, fl(Combo5.SelectedIndex), 1000, gc)
+            If xiaoyi Then
+                Dim hejian As Double = CDbl(Text3.Text)
+                If Combo11.Text = "元" Then hejian = hejian / 10000
+                gc = gc & "效益费：" & geshi(hejian) & "×" & Val(Text4.Text) & "%=" & geshi(hejian * Val(Text4.Text) / 100) & "万元" & vbCrLf
+                fy = fy + hejian * Val(Text4.Text) / 100
+                gc = gc & "基本费+效益费=" & geshi(fy) & "万元" & vbCrLf
+            End If
+        End If
+        xf = Val(Text6.Text)
+        gc = gc & "费用下浮" & xf & "%：" & geshi(fy) & "×(1-" & xf & "%)="
+        fy = fy * (1 - xf / 100)
+        gc = gc & geshi(fy) & "万元"
+        yuan = Math.Round(fy * 10000, 2, MidpointRounding.AwayFromZero)
+        Text2.Text = Format(yuan, "0.00")
+        Text9.Text = CStr(yuan / 10000)
+        Text8.Text = gc
+    End Sub
+    ''' <summary>
+    ''' 差额定率累进: each slice of je inside a bracket is charged at that bracket's rate. x holds
+    ''' the brackets' upper ends (the last bracket has none); the rates fl are per dw (100 or 1000).
+    ''' </summary>
+    Private Function ljjs(ByVal je As Double, ByVal x() As Double, ByVal fl() As Double, ByVal dw As Double, ByRef gc As String) As Double
+        Dim xiaxian As Double, shangxian As Double, fy As Double
+        For i As Integer = 0 To UBound(fl)
+            If i > 0 Then xiaxian = x(i - 1)
+            If i <= UBound(x) Then shangxian = Math.Min(je, x(i)) Else shangxian = je
+            If shangxian <= xiaxian Then Exit For
+            fy = fy + (shangxian - xiaxian) * fl(i) / dw
+            gc = gc & "(" & geshi(shangxian) & "-" & geshi(xiaxian) & ")×" & fl(i) & IIf(dw = 100, "%", "‰") & "=" & geshi((shangxian - xiaxian) * fl(i) / dw) & "万元" & vbCrLf
+        Next
+        gc = gc & "累进合计：" & geshi(fy) & "万元" & vbCrLf
+        Return fy
+    End Function
+    ''' <summary>
+    ''' The fee by straight-line interpolation between the two rows of x and y around je. Below the
+    ''' first row the first row's rate applies; above the last, the rate gxl (%), or where it is 0
+    ''' the last row's fee.
+    ''' </summary>
+    Private Function czjs(ByVal je As Double, ByVal x() As Double, ByVal y() As Double, ByVal gxl As Double, ByRef gc As String) As Double
+        Dim i As Integer = 1, n As Integer = UBound(x), fy As Double
+        If je < x(0) Then
+            fy = je * y(0) / x(0)
+            gc = gc & "计费额低于" & geshi(x(0)) & "万元，按其费率：" & geshi(je) & "×" & geshi(y(0)) & "/" & geshi(x(0)) & "=" & geshi(fy) & "万元" & vbCrLf
+        ElseIf je > x(n) And gxl > 0 Then
+            fy = je * gxl / 100
+            gc = gc & "计费额超过" & geshi(x(n)) & "万元，按" & gxl & "%计：" & geshi(je) & "×" & gxl & "%=" & geshi(fy) & "万元" & vbCrLf
+        ElseIf je > x(n) Then
+            fy = y(n)
+            gc = gc & "计费额超过" & geshi(x(n)) & "万元，取" & geshi(x(n)) & "万元的收费额：" & geshi(fy) & "万元" & vbCrLf
+        Else
+            Do While je > x(i)
+                i = i + 1
+            Loop
+            fy = y(i - 1) + (y(i) - y(i - 1)) * (je - x(i - 1)) / (x(i) - x(i - 1))
+            gc = gc & "内插：" & geshi(y(i - 1)) & "+(" & geshi(y(i)) & "-" & geshi(y(i - 1)) & ")×(" & geshi(je) & "-" & geshi(x(i - 1)) & ")/(" & geshi(x(i)) & "-" & geshi(x(i - 1)) & ")=" & geshi(fy) & "万元" & vbCrLf
+        End If
+        Return fy
+    End Function
+    ' A figure for Text8, without the floating-point tail.
+    Private Function geshi(ByVal x As Double) As String
+        Return CStr(Math.Round(x, 6))
+    End Function
     '以下几个过程基本一致
     Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
         ' CheckedChanged also fires on the option being unchecked. This test keeps the setup to
