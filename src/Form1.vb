@@ -382,6 +382,9 @@ err1:
     End Sub
     Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option2.CheckedChanged
         If eventSender.Checked Then
+            Combo2.Items.Clear()
+            Combo3.Items.Clear()
+            Combo4.Items.Clear()
             Combo2.Items.Add("0.8")
             Combo2.Items.Add("0.9")
             Combo2.Items.Add("1.0")
@@ -433,6 +436,9 @@ err1:
     End Sub
     Private Sub Option3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option3.CheckedChanged
         If eventSender.Checked Then
+            Combo2.Items.Clear()
+            Combo3.Items.Clear()
+            Combo4.Items.Clear()
             Combo2.Items.Add("0.8")
             Combo2.Items.Add("0.9")
             Combo2.Items.Add("1.0")
@@ -472,10 +478,15 @@ err1:
             Combo2.Visible = True
             Combo3.Visible = True
             Combo4.Visible = True
+            Option4.Visible = True
+            Option5.Visible = True
+            Option6.Visible = True
         End If
     End Sub
     Private Sub Option7_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option7.CheckedChanged
         If eventSender.Checked Then
+            Combo2.Items.Clear()
+            Combo4.Items.Clear()
             Combo2.Items.Add("0.7")
             Combo2.Items.Add("0.8")
             Combo2.Items.Add("0.9")
@@ -504,6 +515,7 @@ err1:
             Frame2.Text = "2.请选择前期工作具体内容"
             Frame3.Text = "3.请输入建设项目估算投资额"
             Combo9.Enabled = True
+            Combo9.Items.Clear()
             Combo9.Items.Add("计价格[1999]1283、桂价经字[2000]88")
             ' Combo9 is a DropDownList, so assigning Text only selects an existing item. The
             ' Items.Add above must come first.
@@ -524,7 +536,9 @@ err1:
             Combo4.Visible = True
             ' Pre-project consulting uses just two coefficients (Combo2 and Combo4), so the middle
             ' option and Combo3 are hidden.
+            Option4.Visible = True
             Option5.Visible = False
+            Option6.Visible = True
         End If
     End Sub
     Private Sub Option8_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option8.CheckedChanged
@@ -534,6 +548,7 @@ err1:
             Combo4.Enabled = False
             Combo5.Enabled = True
             Combo10.Enabled = True '启用它，它才能保持住设定的值
+            Combo10.Items.Clear()
             Combo10.Items.Add("桂价协字〔2019〕15号")
             ' Combo10 is a DropDownList, so this Text assignment only takes effect because the
             ' item was added on the line before.

@@ -32,6 +32,17 @@ Public Class FeeTests
         Assert.Equal("169.32025", Fee("设计费", "计价格[2002]10号", "", "4000"))
     End Sub
 
+    <Fact> Sub EachFeeTypeListsOnlyItsOwnCoefficients()
+        f.Option2.Checked = True
+        f.Option3.Checked = True
+        Assert.Equal({"0.8", "0.9", "1.0", "1.1", "1.2"}, f.Combo2.Items.Cast(Of String)())
+        f.Option7.Checked = True
+        Assert.Equal({"0.8", "0.9", "1.0", "1.1", "1.2"}, f.Combo4.Items.Cast(Of String)())
+        f.Option2.Checked = True
+        Assert.Equal({"0.85", "1.0", "1.15", "1.3"}, f.Combo3.Items.Cast(Of String)())
+        Assert.Equal({"1.0", "1.1", "1.6"}, f.Combo4.Items.Cast(Of String)())
+    End Sub
+
     <Fact> Sub SupervisionFee()
         Assert.Equal("629.5", Fee("监理服务费", "发改价格[2007]670号", "", "35000"))
         Assert.Contains("393.4+(708.2-393.4)×(35000-20000)/(40000-20000)=629.5万元", f.Text8.Text)
